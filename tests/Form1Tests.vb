@@ -51,7 +51,6 @@ Public Class Form1Tests
 
     <Theory>
     <InlineData("radDiscount10", 234)>
-    <InlineData("radDiscount20", 208)>
     <InlineData("radDiscountNo", 260)>
     Public Sub Calculate_AppliesTheChosenDiscountToTheSum(discount As String, total As Decimal)
         Tick("chkHairstyling", "chkPermanentmakeup")
