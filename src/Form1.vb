@@ -50,7 +50,6 @@ Public Class Form1
         'calculate subtotal
         If chkMakeover.Checked = True Then
             'if Makeover is checked, display Makeover price ($125)
-            lblMakeover.Text = mdecMAKEOVER_PRICE
             ' FormatCurrency uses the current culture's currency format.
             lblMakeover.Text = FormatCurrency(mdecMAKEOVER_PRICE)
             'add Makeover price ($125) to subtotal 
@@ -63,7 +62,6 @@ Public Class Form1
 
         If chkHairstyling.Checked = True Then
             'if Hairstyling is checked, display Hairstyling price ($60)
-            lblHairstyling.Text = mdecHAIRSTYLING_PRICE
             lblHairstyling.Text = FormatCurrency(mdecHAIRSTYLING_PRICE)
             'add Hairstyling price ($60) to subtotal 
             mdecSubtotal = mdecSubtotal + mdecHAIRSTYLING_PRICE
@@ -74,7 +72,6 @@ Public Class Form1
 
         If chkManicure.Checked = True Then
             'if Manicure is checked, display Manicure price ($35)
-            lblManicure.Text = mdecMANICURE_PRICE
             lblManicure.Text = FormatCurrency(mdecMANICURE_PRICE)
             'add Manicure price ($35) to subtotal 
             mdecSubtotal = mdecSubtotal + mdecMANICURE_PRICE
@@ -85,7 +82,6 @@ Public Class Form1
 
         If chkPermanentmakeup.Checked = True Then
             'if PermanentMakeup is checked, display PermanentMakeup price ($200)
-            lblPermanentmakeup.Text = mdecPERMANENTMAKEUP_PRICE
             lblPermanentmakeup.Text = FormatCurrency(mdecPERMANENTMAKEUP_PRICE)
             'add PermanentMakeup price ($200) to subtotal 
             mdecSubtotal = mdecSubtotal + mdecPERMANENTMAKEUP_PRICE
